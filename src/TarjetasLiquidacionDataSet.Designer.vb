@@ -310,6 +310,7 @@ Public Class TarjetasLiquidacionDataSet
         Public Sub New()
             MyBase.New
             Me.TableName = "TarjetasLiquidacion"
+            Me.Namespace = "http://tempuri.org/TarjetasLiquidacionDataSet.xsd"
             Me.BeginInit
             Me.InitClass
             Me.EndInit

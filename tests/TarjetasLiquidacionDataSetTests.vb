@@ -169,6 +169,9 @@ Public Class TarjetasLiquidacionDataSetTests
         Dim tableXml = SerializeXml(ds.TarjetasLiquidacion)
         Assert.Contains("<TrjLiq>X-A</TrjLiq>", tableXml)
         Assert.Contains(b.ToString(), tableXml)
+        Dim table = CType(New XmlSerializer(GetType(TarjetasLiquidacionDataSet.TarjetasLiquidacionDataTable)).Deserialize(New StringReader(tableXml)), TarjetasLiquidacionDataSet.TarjetasLiquidacionDataTable)
+        Assert.Equal("X-A", table.FindById(a).TrjLiq)
+        Assert.NotNull(table.FindById(b))
     End Sub
 
     <Fact>

@@ -130,8 +130,8 @@ Public Class TarjetasLiquidacionDataSetTests
         Return writer.ToString()
     End Function
 
-    Private Shared Function XmlSerializerRoundTrip(ds As TarjetasLiquidacionDataSet) As TarjetasLiquidacionDataSet
-        Return CType(New XmlSerializer(GetType(TarjetasLiquidacionDataSet)).Deserialize(New StringReader(SerializeXml(ds))), TarjetasLiquidacionDataSet)
+    Private Shared Function XmlSerializerRoundTrip(Of T)(value As T) As T
+        Return CType(New XmlSerializer(GetType(T)).Deserialize(New StringReader(SerializeXml(value))), T)
     End Function
 
 #Disable Warning SYSLIB0011
@@ -169,7 +169,7 @@ Public Class TarjetasLiquidacionDataSetTests
         Dim tableXml = SerializeXml(ds.TarjetasLiquidacion)
         Assert.Contains("<TrjLiq>X-A</TrjLiq>", tableXml)
         Assert.Contains(b.ToString(), tableXml)
-        Dim table = CType(New XmlSerializer(GetType(TarjetasLiquidacionDataSet.TarjetasLiquidacionDataTable)).Deserialize(New StringReader(tableXml)), TarjetasLiquidacionDataSet.TarjetasLiquidacionDataTable)
+        Dim table = XmlSerializerRoundTrip(ds.TarjetasLiquidacion)
         Assert.Equal("X-A", table.FindById(a).TrjLiq)
         Assert.NotNull(table.FindById(b))
     End Sub
